@@ -1,0 +1,11 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        Protected Overrides Sub OnCreateMainForm()
+            MainForm = Global.ZonnewijzerKompas.My.Forms.ZonnewijzerKompas
+        End Sub
+
+    End Class
+
+End Namespace
