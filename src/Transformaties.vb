@@ -1,6 +1,6 @@
 Module Transformaties
 
-    Public Sub Omzettingx0yo()
+    Public Sub Omzettingx0y0()
         x0 = Math.Sin(Uurhoek) * Math.Cos(decl)
         y0 = Math.Cos(Uurhoek) * Math.Cos(decl)
         z0 = Math.Sin(decl)
@@ -38,7 +38,7 @@ Module Transformaties
     End Sub
 
     Public Sub TotaleOmzetting()
-        Omzettingx0yo()
+        Omzettingx0y0()
         Omzettingx1y1()
         Omzettingx2y2()
         Omzettingx3y3()
