@@ -7,9 +7,8 @@ Module Transformaties
     End Sub
 
     Public Sub Omzettingx1y1()
-        Dim w1
         ' Rotates about the x axis by the colatitude, for example 37.844° at latitude 52.156°.
-        w1 = Math.PI / 2 - phi
+        Dim w1 = Math.PI / 2 - phi
         x1 = x0
         y1 = y0 * Math.Cos(w1) - z0 * Math.Sin(w1)
         z1 = y0 * Math.Sin(w1) + z0 * Math.Cos(w1)
