@@ -23,7 +23,6 @@ Public Class ZonnewijzerKompas
     End Sub
 
     Private Sub btnAbout_Click(sender As Object, e As EventArgs) Handles btnAbout.Click
-        Dim btnAbout = My.Forms.AboutBox1
-        btnAbout.Show()
+        My.Forms.AboutBox1.Show()
     End Sub
 End Class
